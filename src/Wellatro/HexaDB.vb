@@ -124,22 +124,22 @@ Public Class HexaDB
     ''' </summary>
     Public Function BuildDataTable()
         Dim oResultTable As New DataTable("SETTING")
-        Dim myDataFileNameColumn As New DataColumn
+        Dim myInputFileColumn As New DataColumn
 
         'csv file setting
-        myDataFileNameColumn.DataType = Type.GetType("System.String")
-        myDataFileNameColumn.ColumnName = "INPUTFILE"
-        oResultTable.Columns.Add(myDataFileNameColumn)
+        myInputFileColumn.DataType = Type.GetType("System.String")
+        myInputFileColumn.ColumnName = "INPUTFILE"
+        oResultTable.Columns.Add(myInputFileColumn)
 
-        Dim myDataFilePathColumn As New DataColumn
-        myDataFilePathColumn.DataType = Type.GetType("System.String")
-        myDataFilePathColumn.ColumnName = "OUTPUTFILE"
-        oResultTable.Columns.Add(myDataFilePathColumn)
+        Dim myOutputFileColumn As New DataColumn
+        myOutputFileColumn.DataType = Type.GetType("System.String")
+        myOutputFileColumn.ColumnName = "OUTPUTFILE"
+        oResultTable.Columns.Add(myOutputFileColumn)
 
-        Dim myDataCategoryColumn As New DataColumn
-        myDataCategoryColumn.DataType = Type.GetType("System.String")
-        myDataCategoryColumn.ColumnName = "DATAFILE"
-        oResultTable.Columns.Add(myDataCategoryColumn)
+        Dim myDataFileColumn As New DataColumn
+        myDataFileColumn.DataType = Type.GetType("System.String")
+        myDataFileColumn.ColumnName = "DATAFILE"
+        oResultTable.Columns.Add(myDataFileColumn)
 
         Dim myFormatColumn As New DataColumn
         myFormatColumn.DataType = Type.GetType("System.String")
