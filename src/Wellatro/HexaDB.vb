@@ -28,7 +28,6 @@ Public Class HexaDB
         Dim oDS As New DataSet
         Dim oDT As New DataTable
         Dim oDSRow As DataRow
-        Dim piResult As Integer
 
         'No custom defined file 
         'insert new one 
@@ -79,8 +78,7 @@ Public Class HexaDB
 
 
         ' A record already exists; 1 is returned only when the update wrote the file.
-        piResult = updateSettingXML(oSetting)
-        If piResult = 1 Then
+        If updateSettingXML(oSetting) = 1 Then
             Return 1
         Else
             Return 0
