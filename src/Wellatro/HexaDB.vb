@@ -89,7 +89,7 @@ Public Class HexaDB
 
     Public Function updateSettingXML(ByVal oSetting As Lookup.Setting) As Integer
         ' Never assigned, so it stays 0 and only the first row is ever updated.
-        Dim bAlreadyhaveRecord As Integer
+        Dim iRecordIndex As Integer
         Dim oVelvaNor As New DataSet
 
         Try
@@ -97,11 +97,11 @@ Public Class HexaDB
 
             ' With no rows nothing is written and the function returns its default 0.
             If oVelvaNor.Tables(0).Rows.Count > 0 Then
-                oVelvaNor.Tables("SETTING").Rows(bAlreadyhaveRecord).Item("INPUTFILE") = oSetting.InputFile
-                oVelvaNor.Tables("SETTING").Rows(bAlreadyhaveRecord).Item("OUTPUTFILE") = oSetting.OutputFile
+                oVelvaNor.Tables("SETTING").Rows(iRecordIndex).Item("INPUTFILE") = oSetting.InputFile
+                oVelvaNor.Tables("SETTING").Rows(iRecordIndex).Item("OUTPUTFILE") = oSetting.OutputFile
 
-                oVelvaNor.Tables("SETTING").Rows(bAlreadyhaveRecord).Item("DATAFILE") = oSetting.DataFile
-                oVelvaNor.Tables("SETTING").Rows(bAlreadyhaveRecord).Item("FORMAT") = oSetting.Format
+                oVelvaNor.Tables("SETTING").Rows(iRecordIndex).Item("DATAFILE") = oSetting.DataFile
+                oVelvaNor.Tables("SETTING").Rows(iRecordIndex).Item("FORMAT") = oSetting.Format
 
                 oVelvaNor.WriteXml(strSettingPath)
 
